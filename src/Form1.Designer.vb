@@ -120,7 +120,7 @@ Partial Class Form1
         'PictureBox3
         '
         Me.PictureBox3.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.PictureBox3.Image = My.Resources.Resources._lightgrey1__Bravanix_Dua_Adventist_Academy_Logo___caldabex__remake
+        Me.PictureBox3.Image = My.Resources.Resources._lightgrey1__Bravanix_Dua_Alnolix_Academy_Logo___caldabex__remake
         Me.PictureBox3.Location = New System.Drawing.Point(130, 160)
         Me.PictureBox3.Name = "PictureBox3"
         Me.PictureBox3.Size = New System.Drawing.Size(70, 37)
@@ -141,7 +141,7 @@ Partial Class Form1
         '
         'PictureBox1
         '
-        Me.PictureBox1.Image = My.Resources.Resources.nordedor_LOGO_1
+        Me.PictureBox1.Image = My.Resources.Resources.rentevexwares_LOGO_1
         Me.PictureBox1.Location = New System.Drawing.Point(36, 14)
         Me.PictureBox1.Name = "PictureBox1"
         Me.PictureBox1.Size = New System.Drawing.Size(114, 21)

@@ -1,0 +1,45 @@
+Imports System.Threading
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+' Starts the wizard as its Sub Main does, on a thread of its own, and runs a test's steps on that thread.
+Friend Class Wizard
+    Public ReadOnly Thread As Thread
+    Public Form As zenvivik.Form1
+
+    Sub New()
+        Dim shown As New ManualResetEvent(False)
+        Thread = New Thread(Sub()
+                                AddHandler Application.Idle, Sub()
+                                                                 If Form Is Nothing Then Form = zenvivik.My.MyProject.Forms.Form1 : shown.Set()
+                                                             End Sub
+                                zenvivik.My.MyApplication.Main(New String() {})
+                            End Sub)
+        Thread.SetApartmentState(ApartmentState.STA)
+        Thread.Start()
+        Assert.True(shown.WaitOne(30000), "the wizard did not start")
+    End Sub
+
+    Function Run(Of T)(ByVal fn As Func(Of T)) As T
+        Return DirectCast(Form.Invoke(fn), T)
+    End Function
+
+    Sub Run(ByVal fn As Action)
+        Form.Invoke(fn)
+    End Sub
+
+    ' Waits until the condition, read on the wizard's thread, holds.
+    Function WaitFor(ByVal cond As Func(Of Boolean), Optional ByVal ms As Integer = 20000) As Boolean
+        Dim until = DateTime.Now.AddMilliseconds(ms)
+        Do
+            If Run(cond) Then Return True
+            Thread.Sleep(100)
+        Loop While DateTime.Now < until
+        Return False
+    End Function
+
+    Sub Close()
+        If Thread.IsAlive Then Run(Sub() Application.Exit())
+        Thread.Join(10000)
+    End Sub
+End Class
