@@ -39,7 +39,10 @@ Friend Class Wizard
     End Function
 
     Sub Close()
-        If Thread.IsAlive Then Run(Sub() Application.Exit())
-        Thread.Join(10000)
+        If Thread.IsAlive Then Run(Sub()
+                                       Form.DisableFormClosing(False)
+                                       Application.Exit()
+                                   End Sub)
+        Assert.True(Thread.Join(10000), "the wizard did not end")
     End Sub
 End Class
