@@ -191,7 +191,7 @@ Public Class Form1
         PStep5PB1.PerformStep()
 
 
-        System.Diagnostics.Process.Start("schtasks", My.Resources.deletetask)
+        System.Diagnostics.Process.Start("schtasks", My.Resources.deletetask).WaitForExit()
         System.Diagnostics.Process.Start("schtasks", My.Resources.createtask)
         PStep5PB1.PerformStep()
         ActivateTab(ActivatedTab + 1)

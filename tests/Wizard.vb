@@ -11,7 +11,7 @@ Friend Class Wizard
         Dim shown As New ManualResetEvent(False)
         Thread = New Thread(Sub()
                                 AddHandler Application.Idle, Sub()
-                                                                 If Form Is Nothing Then Form = zenvivik.My.MyProject.Forms.Form1 : shown.Set()
+                                                                 If Form Is Nothing AndAlso Thread.CurrentThread Is Me.Thread Then Form = zenvivik.My.MyProject.Forms.Form1 : shown.Set()
                                                              End Sub
                                 zenvivik.My.MyApplication.Main(New String() {})
                             End Sub)
