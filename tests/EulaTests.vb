@@ -38,10 +38,7 @@ Public Class EulaTests
                       w.Form.PStep1LL1, {New LinkLabelLinkClickedEventArgs(w.Form.PStep1LL1.Links(0))})
               End Sub)
         Assert.True(w.Thread.Join(10000), "the wizard did not close")
-        Dim until = DateTime.Now.AddSeconds(10)
-        Do Until File.Exists(opened) OrElse DateTime.Now > until
-            Threading.Thread.Sleep(100)
-        Loop
+        Wizard.Poll(Function() File.Exists(opened), 10000)
         Assert.Equal("https://downloads.example/x/rentevex/SAS/eula" & vbLf, File.ReadAllText(opened))
     End Sub
 End Class

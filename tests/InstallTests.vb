@@ -34,10 +34,7 @@ Public Class InstallTests
             For Each f In Files
                 Assert.Equal("content of " & f, File.ReadAllText("C:\nordedor\" & Path.GetFileName(f)))
             Next
-            Dim until = DateTime.Now.AddSeconds(10)
-            Do Until File.ReadAllText(list).Contains("ONLOGON") OrElse DateTime.Now > until
-                Threading.Thread.Sleep(100)
-            Loop
+            Wizard.Poll(Function() File.ReadAllText(list).Contains("ONLOGON"), 10000)
             Assert.Equal("rentevex - app updater" & vbTab & "ONLOGON" & vbTab & """C:\nordedor\rentevex - app updater.exe""" & vbLf,
                          File.ReadAllText(list))
         Finally

@@ -29,11 +29,16 @@ Friend Class Wizard
     End Sub
 
     ' Waits until the condition, read on the wizard's thread, holds.
-    Function WaitFor(ByVal cond As Func(Of Boolean), Optional ByVal ms As Integer = 20000) As Boolean
+    Function WaitFor(ByVal cond As Func(Of Boolean)) As Boolean
+        Return Poll(Function() Run(cond), 20000)
+    End Function
+
+    ' Waits until the condition holds, or ms have passed.
+    Shared Function Poll(ByVal cond As Func(Of Boolean), ByVal ms As Integer) As Boolean
         Dim until = DateTime.Now.AddMilliseconds(ms)
         Do
-            If Run(cond) Then Return True
-            Thread.Sleep(100)
+            If cond() Then Return True
+            Threading.Thread.Sleep(100)
         Loop While DateTime.Now < until
         Return False
     End Function
