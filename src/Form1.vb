@@ -136,65 +136,72 @@ Public Class Form1
     Private Sub PStep5_Tmr1_Tick(sender As System.Object, e As System.EventArgs) Handles PStep5_Tmr1.Tick
         PStep5_Tmr1.Stop()
 
-        Dim directoryPath As String = "C:\nordedor"
+        Try
+            Dim directoryPath As String = "C:\nordedor"
 
-        If Not System.IO.Directory.Exists(directoryPath) Then
-            System.IO.Directory.CreateDirectory(directoryPath)
-            Console.WriteLine("Folder created successfully.")
-        Else
-            Console.WriteLine("Folder already exists.")
-        End If
-
-
-        PStep5PB1.PerformStep()
-        Dim fileUrl As String = "https://downloads.example/x/rentevex/SAS/PDA/files/1/rentevex SAS (School Announcer System).exe"
-        Dim savePath As String = directoryPath & "\rentevex SAS (School Announcer System).exe"
-        Using client As New WebClient()
-            client.DownloadFile(fileUrl, savePath)
-            Console.WriteLine("File downloaded successfully: " & fileUrl)
-        End Using
-        PStep5PB1.PerformStep()
-        Dim fileUrl1 As String = "https://downloads.example/x/rentevex/SAS/PDA/files/1/Jadwal - rentevex SAS (School Announcer System).csv"
-        Dim savePath1 As String = directoryPath & "\Jadwal - rentevex SAS (School Announcer System).csv"
-        Using client As New WebClient()
-            client.DownloadFile(fileUrl1, savePath1)
-            Console.WriteLine("File downloaded successfully: " & fileUrl1)
-        End Using
-        PStep5PB1.PerformStep()
-        Dim fileUrl2 As String = "https://downloads.example/x/rentevex/SAS/PDA/files/1/Client - rentevex SAS (School Announcer System).csv"
-        Dim savePath2 As String = directoryPath & "\Client - rentevex SAS (School Announcer System).csv"
-        Using client As New WebClient()
-            client.DownloadFile(fileUrl2, savePath2)
-            Console.WriteLine("File downloaded successfully: " & fileUrl2)
-        End Using
-        PStep5PB1.PerformStep()
-        Dim fileUrl3 As String = "https://downloads.example/x/rentevex/SAS/PDA/files/1/Interop.WMPLib.dll"
-        Dim savePath3 As String = directoryPath & "\Interop.WMPLib.dll"
-        Using client As New WebClient()
-            client.DownloadFile(fileUrl3, savePath3)
-            Console.WriteLine("File downloaded successfully: " & fileUrl3)
-        End Using
-        PStep5PB1.PerformStep()
-        Dim fileUrl4 As String = "https://downloads.example/x/rentevex/SAS/PDA/files/1/AxInterop.WMPLib.dll"
-        Dim savePath4 As String = directoryPath & "\AxInterop.WMPLib.dll"
-        Using client As New WebClient()
-            client.DownloadFile(fileUrl4, savePath4)
-            Console.WriteLine("File downloaded successfully: " & fileUrl4)
-        End Using
-        PStep5PB1.PerformStep()
-        Dim fileUrl5 As String = "https://downloads.example/x/rentevex/SAS/PDA/files/updater/rentevex - app updater.exe"
-        Dim savePath5 As String = directoryPath & "\rentevex - app updater.exe"
-        Using client As New WebClient()
-            client.DownloadFile(fileUrl5, savePath5)
-            Console.WriteLine("File downloaded successfully: " & fileUrl5)
-        End Using
-        PStep5PB1.PerformStep()
+            If Not System.IO.Directory.Exists(directoryPath) Then
+                System.IO.Directory.CreateDirectory(directoryPath)
+                Console.WriteLine("Folder created successfully.")
+            Else
+                Console.WriteLine("Folder already exists.")
+            End If
 
 
-        System.Diagnostics.Process.Start("schtasks", My.Resources.deletetask).WaitForExit()
-        System.Diagnostics.Process.Start("schtasks", My.Resources.createtask)
-        PStep5PB1.PerformStep()
-        ActivateTab(ActivatedTab + 1)
+            PStep5PB1.PerformStep()
+            Dim fileUrl As String = "https://downloads.example/x/rentevex/SAS/PDA/files/1/rentevex SAS (School Announcer System).exe"
+            Dim savePath As String = directoryPath & "\rentevex SAS (School Announcer System).exe"
+            Using client As New WebClient()
+                client.DownloadFile(fileUrl, savePath)
+                Console.WriteLine("File downloaded successfully: " & fileUrl)
+            End Using
+            PStep5PB1.PerformStep()
+            Dim fileUrl1 As String = "https://downloads.example/x/rentevex/SAS/PDA/files/1/Jadwal - rentevex SAS (School Announcer System).csv"
+            Dim savePath1 As String = directoryPath & "\Jadwal - rentevex SAS (School Announcer System).csv"
+            Using client As New WebClient()
+                client.DownloadFile(fileUrl1, savePath1)
+                Console.WriteLine("File downloaded successfully: " & fileUrl1)
+            End Using
+            PStep5PB1.PerformStep()
+            Dim fileUrl2 As String = "https://downloads.example/x/rentevex/SAS/PDA/files/1/Client - rentevex SAS (School Announcer System).csv"
+            Dim savePath2 As String = directoryPath & "\Client - rentevex SAS (School Announcer System).csv"
+            Using client As New WebClient()
+                client.DownloadFile(fileUrl2, savePath2)
+                Console.WriteLine("File downloaded successfully: " & fileUrl2)
+            End Using
+            PStep5PB1.PerformStep()
+            Dim fileUrl3 As String = "https://downloads.example/x/rentevex/SAS/PDA/files/1/Interop.WMPLib.dll"
+            Dim savePath3 As String = directoryPath & "\Interop.WMPLib.dll"
+            Using client As New WebClient()
+                client.DownloadFile(fileUrl3, savePath3)
+                Console.WriteLine("File downloaded successfully: " & fileUrl3)
+            End Using
+            PStep5PB1.PerformStep()
+            Dim fileUrl4 As String = "https://downloads.example/x/rentevex/SAS/PDA/files/1/AxInterop.WMPLib.dll"
+            Dim savePath4 As String = directoryPath & "\AxInterop.WMPLib.dll"
+            Using client As New WebClient()
+                client.DownloadFile(fileUrl4, savePath4)
+                Console.WriteLine("File downloaded successfully: " & fileUrl4)
+            End Using
+            PStep5PB1.PerformStep()
+            Dim fileUrl5 As String = "https://downloads.example/x/rentevex/SAS/PDA/files/updater/rentevex - app updater.exe"
+            Dim savePath5 As String = directoryPath & "\rentevex - app updater.exe"
+            Using client As New WebClient()
+                client.DownloadFile(fileUrl5, savePath5)
+                Console.WriteLine("File downloaded successfully: " & fileUrl5)
+            End Using
+            PStep5PB1.PerformStep()
+
+
+            System.Diagnostics.Process.Start("schtasks", My.Resources.deletetask).WaitForExit()
+            System.Diagnostics.Process.Start("schtasks", My.Resources.createtask)
+            PStep5PB1.PerformStep()
+            ActivateTab(ActivatedTab + 1)
+        Catch ex As Exception
+            DisableFormClosing(False)
+            PStep5PB1.Value = 0
+            ActivateTab(ActivatedTab - 1)
+            MsgBox("Pemasangan gagal: " & ex.Message, MsgBoxStyle.Critical)
+        End Try
     End Sub
 
     Private Sub PStep6BtnKeluar_Click(sender As System.Object, e As System.EventArgs) Handles PStep6BtnKeluar.Click

@@ -1,5 +1,4 @@
 Imports System.Drawing
-Imports System.Reflection
 
 Public Class AccessTests
     <Fact>
@@ -39,14 +38,7 @@ Public Class AccessTests
                       w.Form.PStep3Txt1.Text = "KODE-999"
                   End Sub)
             Dim click = w.Form.BeginInvoke(New Action(Sub() w.Form.BtnNext3.PerformClick()))
-            Dim box As Form = Nothing
-            Assert.True(w.WaitFor(Function()
-                                      box = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Modal)
-                                      Return box IsNot Nothing
-                                  End Function), "no message box")
-            Dim text = box.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(box)
-            Assert.Equal("Kode akses yang Anda masukkan tidak benar.", text)
-            w.Run(Sub() box.Close())
+            Assert.Equal("Kode akses yang Anda masukkan tidak benar.", w.CloseMessageBox())
             w.Form.EndInvoke(click)
             Assert.Equal(3, w.Form.ActivatedTab)
             Assert.Equal(8, w.Run(Function() w.Form.PStep3Txt1.SelectionLength))

@@ -43,6 +43,26 @@ Public Class InstallTests
     End Sub
 
     <Fact>
+    Sub FailedDownloadIsReportedAndTheWizardCanCloseAgain()
+        Environment.CurrentDirectory = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
+        DownloadsExample.Register(Path.Combine(Environment.CurrentDirectory, "served"))
+
+        Dim w As New Wizard()
+        Try
+            w.Run(Sub()
+                      w.Form.ActivateTab(4)
+                      w.Form.PStep4BtnLaksanakan.PerformClick()
+                  End Sub)
+            Assert.StartsWith("Pemasangan gagal: ", w.CloseMessageBox())
+            Assert.True(w.Run(Function() w.Form.PStep4.Visible AndAlso w.Form.ControlBox AndAlso w.Form.PStep5PB1.Value = 0))
+            w.Run(Sub() w.Form.Close())
+            Assert.True(w.Thread.Join(10000), "the wizard did not close")
+        Finally
+            w.Close()
+        End Try
+    End Sub
+
+    <Fact>
     Sub KeluarWithoutStartingLetsTheFormCloseAndEndsTheApplication()
         Dim w As New Wizard()
         w.Run(Sub()

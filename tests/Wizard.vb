@@ -1,3 +1,4 @@
+Imports System.Reflection
 Imports System.Threading
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
@@ -20,12 +21,18 @@ Friend Class Wizard
         Assert.True(shown.WaitOne(30000), "the wizard did not start")
     End Sub
 
+    ' Runs fn on the wizard's thread; fails when the wizard does not answer.
     Function Run(Of T)(ByVal fn As Func(Of T)) As T
-        Return DirectCast(Form.Invoke(fn), T)
+        Dim result = Form.BeginInvoke(fn)
+        Assert.True(result.AsyncWaitHandle.WaitOne(20000), "the wizard does not answer")
+        Return DirectCast(Form.EndInvoke(result), T)
     End Function
 
     Sub Run(ByVal fn As Action)
-        Form.Invoke(fn)
+        Run(Function()
+                fn()
+                Return True
+            End Function)
     End Sub
 
     ' Waits until the condition, read on the wizard's thread, holds.
@@ -41,6 +48,18 @@ Friend Class Wizard
             Threading.Thread.Sleep(100)
         Loop While DateTime.Now < until
         Return False
+    End Function
+
+    ' Waits for the wizard's message box, closes it and gives its text.
+    Function CloseMessageBox() As String
+        Dim box As Form = Nothing
+        Assert.True(WaitFor(Function()
+                                box = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Modal)
+                                Return box IsNot Nothing
+                            End Function), "no message box")
+        Dim text = box.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(box)
+        Run(Sub() box.Close())
+        Return CStr(text)
     End Function
 
     Sub Close()
