@@ -67,8 +67,7 @@ Public Class Form1
     Public Function EncodeBase64(ByVal input As String) As String
         Try
             Dim bytes As Byte() = Encoding.UTF8.GetBytes(input)
-            Dim encoded As String = Convert.ToBase64String(bytes)
-            Return encoded
+            Return Convert.ToBase64String(bytes)
         Catch ex As Exception
             Return Nothing
         End Try
@@ -77,8 +76,7 @@ Public Class Form1
     Public Function DecodeBase64(ByVal input As String) As String
         Try
             Dim bytes As Byte() = Convert.FromBase64String(input)
-            Dim decoded As String = Encoding.UTF8.GetString(bytes)
-            Return decoded
+            Return Encoding.UTF8.GetString(bytes)
         Catch ex As Exception
             Return Nothing
         End Try
